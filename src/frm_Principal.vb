@@ -213,4 +213,328 @@ Partial Class frm_Principal
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lblDll As System.Windows.Forms.Label
 
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.tmrIdiomas = New System.Windows.Forms.Timer(Me.components)
+        Me.LblInfo_Zoom3 = New System.Windows.Forms.Label()
+        Me.LblInfo_Zoom4 = New System.Windows.Forms.Label()
+        Me.LblInfo_Zoom1 = New System.Windows.Forms.Label()
+        Me.lblInfo_bandera = New System.Windows.Forms.Label()
+        Me.LblInfo_Zoom2 = New System.Windows.Forms.Label()
+        Me.frHijo = New System.Windows.Forms.Panel()
+        Me.chMostrarEnCaja = New System.Windows.Forms.CheckBox()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.lblPos = New System.Windows.Forms.Label()
+        Me.bt_botonSig = New System.Windows.Forms.Button()
+        Me.bt_botonAnt = New System.Windows.Forms.Button()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.lblEjemploColor = New System.Windows.Forms.Label()
+        Me.picColor = New System.Windows.Forms.PictureBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.txtSegundoImpuesto = New System.Windows.Forms.TextBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.txtImpuesto = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.txtPrecio = New System.Windows.Forms.TextBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.grid_PackSPA = New System.Windows.Forms.DataGridView()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.txtnombre = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.txtcodigo = New System.Windows.Forms.TextBox()
+        Me.fr_SeparacionH1 = New System.Windows.Forms.Panel()
+        Me.lblCodigo = New System.Windows.Forms.Label()
+        Me.lblTitulo = New System.Windows.Forms.Label()
+        Me.Bandera = New System.Windows.Forms.PictureBox()
+        Me.fr_botones = New System.Windows.Forms.Panel()
+        Me.fm_boton = New System.Windows.Forms.Panel()
+        Me.cmdCancelar = New System.Windows.Forms.Button()
+        Me.cmdAceptar = New System.Windows.Forms.Button()
+        Me.lblMensajeEliminar = New System.Windows.Forms.Label()
+        Me.cmdEliminar = New System.Windows.Forms.Button()
+        Me.cmdBuscar = New System.Windows.Forms.Button()
+        Me.cmdNuevo = New System.Windows.Forms.Button()
+        Me.cmdRecuperar = New System.Windows.Forms.Button()
+        Me.cmdUltimo = New System.Windows.Forms.Button()
+        Me.cmdSiguiente = New System.Windows.Forms.Button()
+        Me.cmdAnterior = New System.Windows.Forms.Button()
+        Me.cmdPrimero = New System.Windows.Forms.Button()
+        Me.cmd_Ayuda = New System.Windows.Forms.Button()
+        Me.cmd_Salir = New System.Windows.Forms.Button()
+        Me.ImagenTitulo = New System.Windows.Forms.Button()
+        Me.Frame4 = New System.Windows.Forms.Panel()
+        Me.lbIdiomas = New System.Windows.Forms.ListBox()
+        Me.fr_Zoom4 = New System.Windows.Forms.Button()
+        Me.fr_Zoom3 = New System.Windows.Forms.Button()
+        Me.fr_Zoom2 = New System.Windows.Forms.Button()
+        Me.fr_Zoom1 = New System.Windows.Forms.Button()
+        Me.fr_cabecera = New System.Windows.Forms.Panel()
+        Me.panelSeccionesMto = New PanelTactil.PanelTactil()
+        Me.lblSeccionSeleccionada = New System.Windows.Forms.Label()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.cmdModSesiones = New System.Windows.Forms.Button()
+        Me.grid_DetallePack = New System.Windows.Forms.DataGridView()
+        Me.frModSesiones = New System.Windows.Forms.Panel()
+        Me.cmdCancelarSesiones = New System.Windows.Forms.Button()
+        Me.cmdAceptarSesiones = New System.Windows.Forms.Button()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.gridServicios = New System.Windows.Forms.DataGridView()
+        Me.CodigoCliente = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Nombre = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Precio = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.txtSesiones = New System.Windows.Forms.TextBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.descDia = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.nomServicio = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Dia = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.codServicio = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.lblDia = New System.Windows.Forms.Label()
+        Me.btDiaDespues = New System.Windows.Forms.Button()
+        Me.btDiaAntes = New System.Windows.Forms.Button()
+        Me.lblNomPack = New System.Windows.Forms.Label()
+        Me.grid_DetallesMod = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.codcliente = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.servicioNom = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.fr_SeparacionH2 = New System.Windows.Forms.Panel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lblDll = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        Me.grid_PackSPA.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CodigoCliente, Me.Nombre, Me.Precio})
+        Me.grid_DetallePack.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.descDia, Me.nomServicio, Me.Dia, Me.codServicio})
+        Me.grid_DetallesMod.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})
+        Me.gridServicios.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.codcliente, Me.servicioNom})
+        Me.CodigoCliente.HeaderText = "CodigoCliente"
+        Me.Nombre.HeaderText = "Nombre"
+        Me.Precio.HeaderText = "Precio"
+        Me.descDia.HeaderText = "descDia"
+        Me.nomServicio.HeaderText = "nomServicio"
+        Me.Dia.HeaderText = "Dia"
+        Me.codServicio.HeaderText = "codServicio"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "DataGridViewTextBoxColumn4"
+        Me.codcliente.HeaderText = "codcliente"
+        Me.servicioNom.HeaderText = "servicioNom"
+        '
+        'frm_Principal
+        '
+        Me.ClientSize = New System.Drawing.Size(1200, 720)
+        Me.Text = "PackSPA"
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.frHijo, Me.frModSesiones, Me.panelSeccionesMto, Me.fr_SeparacionH2, Me.fr_SeparacionH1, Me.fr_botones, Me.fr_cabecera})
+        Me.frHijo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.frModSesiones.Dock = System.Windows.Forms.DockStyle.Right
+        Me.frModSesiones.Width = 360
+        Me.panelSeccionesMto.Dock = System.Windows.Forms.DockStyle.Left
+        Me.fr_SeparacionH2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.fr_SeparacionH2.Height = 4
+        Me.fr_SeparacionH1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.fr_SeparacionH1.Height = 4
+        Me.fr_botones.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.fr_botones.Height = 30
+        Me.fr_cabecera.Dock = System.Windows.Forms.DockStyle.Top
+        Me.fr_cabecera.Height = 64
+        '
+        'fr_cabecera
+        '
+        Me.fr_cabecera.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblTitulo, Me.Label1, Me.ImagenTitulo, Me.fr_Zoom1, Me.LblInfo_Zoom1, Me.fr_Zoom2, Me.LblInfo_Zoom2, Me.fr_Zoom3, Me.LblInfo_Zoom3, Me.fr_Zoom4, Me.LblInfo_Zoom4, Me.Frame4, Me.Bandera, Me.lblInfo_bandera, Me.lblDll})
+        Me.lblTitulo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Label1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.ImagenTitulo.Dock = System.Windows.Forms.DockStyle.Left
+        Me.fr_Zoom1.Dock = System.Windows.Forms.DockStyle.Right
+        Me.fr_Zoom1.Width = 40
+        Me.LblInfo_Zoom1.Dock = System.Windows.Forms.DockStyle.Right
+        Me.LblInfo_Zoom1.Width = 40
+        Me.fr_Zoom2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.fr_Zoom2.Width = 40
+        Me.LblInfo_Zoom2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.LblInfo_Zoom2.Width = 40
+        Me.fr_Zoom3.Dock = System.Windows.Forms.DockStyle.Right
+        Me.fr_Zoom3.Width = 40
+        Me.LblInfo_Zoom3.Dock = System.Windows.Forms.DockStyle.Right
+        Me.LblInfo_Zoom3.Width = 40
+        Me.fr_Zoom4.Dock = System.Windows.Forms.DockStyle.Right
+        Me.fr_Zoom4.Width = 40
+        Me.LblInfo_Zoom4.Dock = System.Windows.Forms.DockStyle.Right
+        Me.LblInfo_Zoom4.Width = 40
+        Me.Frame4.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Bandera.Dock = System.Windows.Forms.DockStyle.Right
+        Me.lblInfo_bandera.Dock = System.Windows.Forms.DockStyle.Right
+        Me.lblDll.Dock = System.Windows.Forms.DockStyle.Right
+        '
+        'Frame4
+        '
+        Me.Frame4.Controls.AddRange(New System.Windows.Forms.Control() {Me.lbIdiomas})
+        Me.lbIdiomas.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'fr_botones
+        '
+        Me.fr_botones.Controls.AddRange(New System.Windows.Forms.Control() {Me.fm_boton})
+        Me.fm_boton.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'fm_boton
+        '
+        Me.fm_boton.Controls.AddRange(New System.Windows.Forms.Control() {Me.cmd_Ayuda, Me.cmd_Salir, Me.cmdUltimo, Me.cmdSiguiente, Me.cmdAnterior, Me.cmdPrimero, Me.cmdRecuperar, Me.lblMensajeEliminar, Me.cmdEliminar, Me.cmdCancelar, Me.cmdAceptar, Me.cmdBuscar, Me.cmdNuevo})
+        Me.cmd_Ayuda.Dock = System.Windows.Forms.DockStyle.Right
+        Me.cmd_Ayuda.Text = "Ayuda"
+        Me.cmd_Salir.Dock = System.Windows.Forms.DockStyle.Right
+        Me.cmd_Salir.Text = "Salir"
+        Me.cmdUltimo.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdUltimo.Text = "Último"
+        Me.cmdSiguiente.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdSiguiente.Text = "Siguiente"
+        Me.cmdAnterior.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdAnterior.Text = "Anterior"
+        Me.cmdPrimero.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdPrimero.Text = "Primero"
+        Me.cmdRecuperar.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdRecuperar.Text = "Recuperar"
+        Me.lblMensajeEliminar.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdEliminar.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdEliminar.Text = "Eliminar"
+        Me.cmdCancelar.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdCancelar.Text = "Cancelar"
+        Me.cmdAceptar.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdAceptar.Text = "Aceptar"
+        Me.cmdBuscar.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdBuscar.Text = "Buscar"
+        Me.cmdNuevo.Dock = System.Windows.Forms.DockStyle.Left
+        Me.cmdNuevo.Text = "Nuevo"
+        '
+        'panelSeccionesMto
+        '
+        Me.panelSeccionesMto.Controls.AddRange(New System.Windows.Forms.Control() {Me.Panel2, Me.lblSeccionSeleccionada})
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblSeccionSeleccionada.Dock = System.Windows.Forms.DockStyle.Top
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label10})
+        Me.Label10.Dock = System.Windows.Forms.DockStyle.Top
+        '
+        'frModSesiones
+        '
+        Me.frModSesiones.Controls.AddRange(New System.Windows.Forms.Control() {Me.grid_DetallesMod, Me.cmdAceptarSesiones, Me.cmdCancelarSesiones, Me.Label17, Me.Label16, Me.Panel6, Me.Label14, Me.Label13, Me.txtSesiones, Me.Label9, Me.gridServicios, Me.lblNomPack})
+        Me.grid_DetallesMod.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.cmdAceptarSesiones.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.cmdAceptarSesiones.Text = "Aceptar"
+        Me.cmdCancelarSesiones.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.cmdCancelarSesiones.Text = "Cancelar"
+        Me.Label17.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label16.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel6.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel6.Height = 25
+        Me.Label14.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label13.Dock = System.Windows.Forms.DockStyle.Top
+        Me.txtSesiones.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label9.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label9.Text = "Sesiones"
+        Me.gridServicios.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lblNomPack.Dock = System.Windows.Forms.DockStyle.Top
+        '
+        'Panel6
+        '
+        Me.Panel6.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblDia, Me.Label5, Me.btDiaAntes, Me.btDiaDespues})
+        Me.lblDia.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Label5.Dock = System.Windows.Forms.DockStyle.Left
+        Me.btDiaAntes.Dock = System.Windows.Forms.DockStyle.Left
+        Me.btDiaAntes.Width = 90
+        Me.btDiaAntes.Text = "Día antes"
+        Me.btDiaDespues.Dock = System.Windows.Forms.DockStyle.Right
+        Me.btDiaDespues.Width = 90
+        Me.btDiaDespues.Text = "Día después"
+        '
+        'frHijo
+        '
+        Me.frHijo.Controls.AddRange(New System.Windows.Forms.Control() {Me.grid_DetallePack, Me.Panel4, Me.Panel5, Me.grid_PackSPA, Me.Panel1})
+        Me.grid_DetallePack.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel4.Height = 25
+        Me.Panel5.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel5.Height = 25
+        Me.grid_PackSPA.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Left
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label24, Me.chMostrarEnCaja, Me.Panel3, Me.Label6, Me.Label4, Me.Label7, Me.txtSegundoImpuesto, Me.Label8, Me.txtImpuesto, Me.Label11, Me.txtPrecio, Me.Label12, Me.txtnombre, Me.Label2, Me.txtcodigo, Me.lblCodigo})
+        Me.Label24.Dock = System.Windows.Forms.DockStyle.Top
+        Me.chMostrarEnCaja.Dock = System.Windows.Forms.DockStyle.Top
+        Me.chMostrarEnCaja.Text = "Mostrar en caja"
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel3.Height = 40
+        Me.Label6.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label7.Dock = System.Windows.Forms.DockStyle.Top
+        Me.txtSegundoImpuesto.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label8.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label8.Text = "Segundo impuesto"
+        Me.txtImpuesto.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label11.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label11.Text = "Impuesto"
+        Me.txtPrecio.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label12.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label12.Text = "Precio"
+        Me.txtnombre.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label2.Text = "Nombre"
+        Me.txtcodigo.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lblCodigo.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lblCodigo.Text = "Código"
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblEjemploColor, Me.picColor})
+        Me.lblEjemploColor.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.picColor.Dock = System.Windows.Forms.DockStyle.Left
+        '
+        'Panel4
+        '
+        Me.Panel4.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblPos, Me.Label18, Me.bt_botonAnt, Me.bt_botonSig})
+        Me.lblPos.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Label18.Dock = System.Windows.Forms.DockStyle.Left
+        Me.bt_botonAnt.Dock = System.Windows.Forms.DockStyle.Left
+        Me.bt_botonAnt.Text = "Anterior"
+        Me.bt_botonSig.Dock = System.Windows.Forms.DockStyle.Right
+        Me.bt_botonSig.Text = "Siguiente"
+        '
+        'Panel5
+        '
+        Me.Panel5.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label3, Me.cmdModSesiones})
+        Me.Label3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.cmdModSesiones.Dock = System.Windows.Forms.DockStyle.Right
+        Me.cmdModSesiones.Width = 120
+        Me.cmdModSesiones.Text = "Modificar sesiones"
+        Me.ResumeLayout(False)
+    End Sub
 End Class
